@@ -62,7 +62,7 @@ Public Class Main
             Rate = Interest1.Text / 100 / 12
             ' The balance goes in negative so the payment comes out positive; 100000 at 0.005 over
             ' 360 months gives about 599.55.
-            PM = Pmt(Term1.Text * 12, Rate, -1 * Bal)
+            PM = Pmt(Term1.Text * 12, Rate * 100, -1 * Bal, 0)
 
             ' Row 0 holds only the opening balance.
             Call AddRow1(0, 0, 0, 0, Bal)
@@ -74,7 +74,7 @@ Public Class Main
                 ' The new payment is spread over the months left, on the balance at that month.
                 If Row = InterestYear.Text * 12 Then
                     Rate = NewRate.Text / 100 / 12
-                    PM = Pmt(Term1.Text * 12 - Row, Rate, -1 * Bal)
+                    PM = Pmt(Term1.Text * 12 - Row, Rate * 100, -1 * Bal, 0)
                 End If
             End If
 
@@ -89,7 +89,7 @@ Public Class Main
             If InterestOnly.Checked = True Then
                 ' The same recomputation runs when the interest-only period ends.
                 If Row = YearsInterestOnly1.Text * 12 Then
-                    PM = Pmt(Term1.Text * 12 - Row, Rate, -1 * Bal)
+                    PM = Pmt(Term1.Text * 12 - Row, Rate * 100, -1 * Bal, 0)
                 End If
             End If
 
@@ -208,6 +208,6 @@ Public Class Main
 #End Region
 
     Private Sub ButtonInst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInst.Click
-        System.Diagnostics.Process.Start("http://www.calc-publisher.example/software/help.html")
+        Instructions.Show()
     End Sub
 End Class
