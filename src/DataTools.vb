@@ -47,6 +47,8 @@ Module DataTools
         Dim Y As Single = e.MarginBounds.Top
         Dim Col As Integer
 
+        ' Mono's print graphics take display units as points (1/72 inch), not hundredths of an inch.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.ScaleTransform(0.72, 0.72)
         e.Graphics.DrawString(PrintTitle, Grid.Font, Brushes.Black, e.MarginBounds.Left, Y)
         Y = Y + LineHeight * 2
         For Col = 0 To Grid.Columns.Count - 1
