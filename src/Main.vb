@@ -74,7 +74,7 @@ Public Class Main
                 ' The new payment is spread over the months left, on the balance at that month.
                 If Row = InterestYear.Text * 12 Then
                     Rate = NewRate.Text / 100 / 12
-                    PM = Pmt(Term1.Text * 12 - Row, Rate * 100, -1 * Bal, 0)
+                    PM = Pmt(Term1.Text * 12 - Row + 1, Rate * 100, -1 * Bal, 0)
                 End If
             End If
 
