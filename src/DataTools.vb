@@ -6,8 +6,6 @@ Option Explicit On
 ''' </summary>
 Module DataTools
 
-    Public PrintDialog1 As PrintDialog
-
     Public Grid As DataGridView
     Public PrintTitle As String
     Public NextRow As Integer
@@ -23,7 +21,7 @@ Module DataTools
 
         PrintDocument1 = New System.Drawing.Printing.PrintDocument
         PrintDocument1.DocumentName = Title
-        PrintDialog1 = New PrintDialog
+        Dim PrintDialog1 As New PrintDialog
         PrintDialog1.Document = PrintDocument1
 
         Try
