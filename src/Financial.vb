@@ -45,7 +45,7 @@ Module Financial
         'Pmt is the constant amount paid each period, and FV is the future value
         'see page 135 in Mathematics with Applications by Orr, Ulman, Sandgren,
         'and Jacobs, published in 1983 by Bellamy and Associates, Inc.
-        N = Math.Log(1 / (1 - (PV * (I / 100) / Pmt))) / Math.Log(1 + I / 100)
+        N = Math.Log((Pmt - FV * I / 100) / (Pmt + PV * I / 100)) / Math.Log(1 + I / 100)
     End Function
 
     Public Function I(ByVal N As Double, ByVal PV As Double, ByVal Pmt As Double, ByVal FV As Double) As Double
@@ -100,7 +100,7 @@ Module Financial
         'where N is the number of payment periods, I is the percent interest
         'per period, PV is the present value, and Pmt is the constant
         'amount paid each period
-        FV = PV * (1 + I / 100) ^ N + Pmt * Sn(CLng(N), I / 100)
+        FV = -1 * (PV * (1 + I / 100) ^ N + Pmt * Sn(CLng(N), I / 100))
     End Function
 
 End Module

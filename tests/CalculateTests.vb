@@ -75,6 +75,16 @@ Public Class CalculateTests
     End Sub
 
     <Fact>
+    Public Sub TimeValueFunctionsShareOneSignConvention()
+        ' A present value fed back to FV, or to N, with the same payment and rate gives back
+        ' the future value and the number of periods.
+        Dim Present As Double = PV(12, 1, -100, 500)
+        Assert.Equal(500, FV(12, 1, Present, -100), 6)
+        Assert.Equal(12, N(1, Present, -100, 500), 6)
+        Assert.Equal(12, N(1, 1000, Pmt(12, 1, 1000, 0), 0), 6)
+    End Sub
+
+    <Fact>
     Public Sub MissingOrInvalidDataIsReported()
         Using F As Main = ShowMain()
             F.Interest1.Text = "6"
