@@ -3,7 +3,7 @@ Option Explicit On
 Imports System.Drawing.Printing
 
 ''' <summary>
-''' Each PrintForm call replaces these shared objects, and PrintPage reads them.
+''' Each PrintForm call releases and replaces these shared objects, and PrintPage reads them.
 ''' </summary>
 Module FormPrinter
 
@@ -26,6 +26,14 @@ Module FormPrinter
         oWidth = Width
         oHeight = Height
 
+        ' The previous call's capture, picture box, document and dialogs are released first.
+        If Pic IsNot Nothing Then
+            If Pic.Image IsNot Nothing Then Pic.Image.Dispose()
+            Pic.Dispose()
+            PrintDocument1.Dispose()
+            PrintDialog1.Dispose()
+            PageSetupDialog1.Dispose()
+        End If
         PageSetupDialog1 = New PageSetupDialog
         PrintDocument1 = New PrintDocument
         PrintDialog1 = New PrintDialog

@@ -94,7 +94,7 @@ Public Class Main
             End If
 
             ' Once the balance drops below one payment the loop stops, and the remainder is paid
-            ' in one final row.
+            ' with its month's interest in one final row.
             If Bal >= PM Then
 
                 If InterestOnly.Checked = True Then
@@ -118,14 +118,14 @@ Public Class Main
 
             ' After a full loop Row is one past the last month, so this row never repeats a key.
             If Bal > 0 Then
-                Call AddRow1(Row, Bal, Bal, 0, 0)
+                Call AddRow1(Row, Bal + Bal * Rate, Bal, Bal * Rate, 0)
             End If
 
             ' Rows(1) is the first payment, so an interest-only start shows the interest-only
             ' amount here.
             MonthlyPayment.Text = Format(Amort.Rows(1)(1), "Currency")
         Catch
-            MsgBox("Error")
+            Throw
         End Try
     End Sub
 

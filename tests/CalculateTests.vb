@@ -11,7 +11,7 @@ Public Class CalculateTests
             Assert.Equal(361, F.DataGridView1.Rows.Count)
             Assert.Equal("0 $0.00 $0.00 $0.00 $100,000.00", RowText(F, 0))
             Assert.Equal("1 $599.55 $500.00 $99.55 $99,900.45", RowText(F, 1))
-            Assert.Equal("360 $596.57 $0.00 $596.57 $0.00", LastRowText(F))
+            Assert.Equal("360 $599.55 $2.98 $596.57 $0.00", LastRowText(F))
         End Using
     End Sub
 
@@ -25,7 +25,7 @@ Public Class CalculateTests
             Assert.Equal("$500.00", F.MonthlyPayment.Text)
             Assert.Equal("60 $500.00 $500.00 $0.00 $100,000.00", RowText(F, 60))
             Assert.Equal("61 $644.30 $500.00 $144.30 $99,855.70", RowText(F, 61))
-            Assert.Equal("360 $641.10 $0.00 $641.10 $0.00", LastRowText(F))
+            Assert.Equal("360 $644.30 $3.21 $641.10 $0.00", LastRowText(F))
         End Using
     End Sub
 
@@ -40,7 +40,7 @@ Public Class CalculateTests
             Assert.Equal("$599.55", F.MonthlyPayment.Text)
             Assert.Equal("119 $599.55 $420.23 $179.32 $83,865.95", RowText(F, 119))
             Assert.Equal("120 $700.31 $559.11 $141.20 $83,724.74", RowText(F, 120))
-            Assert.Equal("360 $695.67 $0.00 $695.67 $0.00", LastRowText(F))
+            Assert.Equal("360 $700.31 $4.64 $695.67 $0.00", LastRowText(F))
         End Using
     End Sub
 
@@ -54,7 +54,7 @@ Public Class CalculateTests
 
             Assert.Equal("59 $599.55 $466.60 $132.95 $93,187.97", RowText(F, 59))
             Assert.Equal("60 $599.55 $415.94 $183.61 $83,004.36", RowText(F, 60))
-            Assert.Equal("297 $157.60 $0.00 $157.60 $0.00", LastRowText(F))
+            Assert.Equal("297 $158.39 $0.79 $157.60 $0.00", LastRowText(F))
         End Using
     End Sub
 

@@ -17,7 +17,8 @@ Public Class PrintTests
 
         Dim Text As String = Nothing
         For Wait As Integer = 1 To 60
-            Dim Printed = Directory.GetFiles(Folder, "*.pdf").Except(Before)
+            ' cups-pdf makes the folder with the first PDF.
+            Dim Printed = If(Directory.Exists(Folder), Directory.GetFiles(Folder, "*.pdf"), {}).Except(Before)
             If Printed.Any Then Text = PdfText(Printed.First)
             If Text IsNot Nothing Then Exit For
             Threading.Thread.Sleep(1000)
@@ -28,7 +29,7 @@ Public Class PrintTests
         Assert.Contains("Amortization", Lines)
         Assert.Contains("# Pmt Interest Principle Balance", Lines)
         Assert.Contains("1 $599.55 $500.00 $99.55 $99,900.45", Lines)
-        Assert.Contains("360 $596.57 $0.00 $596.57 $0.00", Lines)
+        Assert.Contains("360 $599.55 $2.98 $596.57 $0.00", Lines)
         For Payment As Integer = 0 To 360
             Assert.Single(Lines, Function(L) L.StartsWith(Payment & " $"))
         Next
