@@ -16,7 +16,7 @@ Public Class Main
     ''' Fill1 must run before Totals, because Totals reads the payment that Fill1 writes to
     ''' MonthlyPayment. Only Amount1 is checked for blank; other bad input lands in a Catch.
     ''' </summary>
-    Private Sub ButtonCompare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculate.Click
+    Private Sub ButtonCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculate.Click
         Try
             If Amount1.Text <> "" Then
                 Fill1()
@@ -29,11 +29,11 @@ Public Class Main
         End Try
     End Sub
 
-    Private Sub ButtonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrintA.Click
+    Private Sub ButtonPrintA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrintA.Click
         DataTools.PrintMe(DataGridView1, "Amortization", False)
     End Sub
 
-    Private Sub ButtonPrint_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
+    Private Sub ButtonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
         FormPrinter.PrintForm(Me, 600, 450)
     End Sub
 
