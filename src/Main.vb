@@ -44,7 +44,6 @@ Public Class Main
     'Fill Amortization 1
     Sub Fill1()
         Try
-            Dim BalDue As Double
             Dim Bal As Double
             Dim PM As Double
             Dim Rate As Double
@@ -56,8 +55,7 @@ Public Class Main
 
             ' The table was just cleared because Payment is its primary key, so a rerun without
             ' clearing would repeat keys.
-            BalDue = Amount1.Text
-            Bal = BalDue
+            Bal = Amount1.Text
             ' Annual percent to a monthly fraction, e.g. 6 becomes 0.005.
             Rate = Interest1.Text / 100 / 12
             ' The balance goes in negative so the payment comes out positive; 100000 at 0.005 over
