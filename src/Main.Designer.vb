@@ -32,7 +32,7 @@ Partial Class Main
         Me.ButtonCalculate = New System.Windows.Forms.Button
         Me.DataSet1 = New System.Data.DataSet
         Me.Amort = New System.Data.DataTable
-        Me.DataColumn1 = New System.Data.DataColumn
+        Me.Payment = New System.Data.DataColumn
         Me.Amount = New System.Data.DataColumn
         Me.Interest = New System.Data.DataColumn
         Me.Principle = New System.Data.DataColumn
@@ -198,17 +198,17 @@ Partial Class Main
         '
         'Amort
         '
-        Me.Amort.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn1, Me.Amount, Me.Interest, Me.Principle, Me.Balance})
+        Me.Amort.Columns.AddRange(New System.Data.DataColumn() {Me.Payment, Me.Amount, Me.Interest, Me.Principle, Me.Balance})
         Me.Amort.Constraints.AddRange(New System.Data.Constraint() {New System.Data.UniqueConstraint("Constraint1", New String() {"Payment"}, True)})
-        Me.Amort.PrimaryKey = New System.Data.DataColumn() {Me.DataColumn1}
+        Me.Amort.PrimaryKey = New System.Data.DataColumn() {Me.Payment}
         Me.Amort.TableName = "Amort"
         '
-        'DataColumn1
+        'Payment
         '
-        Me.DataColumn1.AllowDBNull = False
-        Me.DataColumn1.Caption = "Payment"
-        Me.DataColumn1.ColumnName = "Payment"
-        Me.DataColumn1.DataType = GetType(Short)
+        Me.Payment.AllowDBNull = False
+        Me.Payment.Caption = "Payment"
+        Me.Payment.ColumnName = "Payment"
+        Me.Payment.DataType = GetType(Short)
         '
         'Amount
         '
@@ -756,7 +756,7 @@ Partial Class Main
     Friend WithEvents ButtonCalculate As System.Windows.Forms.Button
     Friend WithEvents DataSet1 As System.Data.DataSet
     Friend WithEvents Amort As System.Data.DataTable
-    Friend WithEvents DataColumn1 As System.Data.DataColumn
+    Friend WithEvents Payment As System.Data.DataColumn
     Friend WithEvents Amount As System.Data.DataColumn
     Friend WithEvents Interest As System.Data.DataColumn
     Friend WithEvents Principle As System.Data.DataColumn
